@@ -81,7 +81,7 @@ Friend NotInheritable Class Dialogs
 
     Private Shared Function NameBox(ByVal parent As Control) As Control
         For Each child As Control In parent.Controls
-            If TypeOf child Is ComboBox Then Return child
+            If TypeOf child Is ComboBox AndAlso CType(child, ComboBox).DropDownStyle = ComboBoxStyle.DropDown Then Return child
             Dim found As Control = NameBox(child)
             If found IsNot Nothing Then Return found
         Next

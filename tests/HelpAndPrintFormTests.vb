@@ -1,0 +1,50 @@
+Imports System.Drawing.Printing
+
+''' <summary>The help window, its pages, and the card print form.</summary>
+Public Class HelpAndPrintFormTests
+
+    <Fact>
+    Public Sub EveryHelpTopicOpensAndItsPageLiesBesideTheProgram()
+        Ui.Run(Sub()
+                   Dim program As String = IO.Path.GetDirectoryName(GetType(Form1).Assembly.Location)
+                   For Each page As String In {"index.html", "instructions.htm", "filemenu.html", "editmenu.html", "viewmenu.html", "helpmenu.html",
+                                               "browse.html", "auto-fill.html", "colors.html", "calibration.html", "options.html", "support.html"}
+                       Assert.True(IO.File.Exists(IO.Path.Combine(program, "AppHelp", page)), page)
+                   Next
+
+                   Dim topics As New Create_a_Card_2010.Help()
+                   topics.Show()
+                   topics.SetBounds(70, 80, 500, 420)
+                   Dim nodes As New Stack(Of TreeNode)(topics.TreeView1.Nodes.Cast(Of TreeNode))
+                   Do While nodes.Count > 0
+                       Dim node As TreeNode = nodes.Pop()
+                       topics.TreeView1.SelectedNode = node
+                       Assert.Same(node, topics.TreeView1.SelectedNode)
+                       For Each child As TreeNode In node.Nodes
+                           nodes.Push(child)
+                       Next
+                   Loop
+                   topics.Close()
+
+                   Dim again As New Create_a_Card_2010.Help()
+                   again.Show()
+                   Assert.Equal(New Rectangle(70, 80, 500, 420), again.Bounds)
+                   again.Close()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ViewCardPrintButtonPrintsTheWindowThroughPrintForm()
+        Ui.Run(Sub()
+                   Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName() & ".ps")
+                   Dim view As New frmViewCard()
+                   view.Show()
+                   view.PrintForm1.PrintAction = PrintAction.PrintToFile
+                   view.PrintForm1.PrintFileName = file
+                   view.PrintButton.PerformClick()
+                   Assert.False(view.PrintButton.Visible)
+                   Assert.StartsWith("%!PS", IO.File.ReadAllText(file))
+                   view.Close()
+               End Sub)
+    End Sub
+End Class

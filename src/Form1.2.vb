@@ -833,7 +833,7 @@ Partial Public Class Form1
         lic.Load()
         If (lic.IsEvaluationLicense()) Then
             Using mark As New Font("Arial", 24, FontStyle.Bold)
-                e.Graphics.DrawString(LabDemo.Text, mark, Brushes.Red, 60, 110)
+                DrawText(e.Graphics, LabDemo.Text, mark, Brushes.Red, 60, 110)
             End Using
         End If
     End Sub
@@ -867,8 +867,8 @@ Partial Public Class Form1
             If TipStop() > "" Then titles.Add("Tip stop: " & TipStop())
             If JawSide() > "" Then titles.Add(JawSide())
             GetFontColor(TopTitles, myBrush)
-            g.DrawString(txtCardTitle.Text, bold, myBrush, 50, 10)
-            g.DrawString(String.Join("     ", titles), plain, myBrush, 50, 26)
+            DrawText(g, txtCardTitle.Text, bold, myBrush, 50, 10)
+            DrawText(g, String.Join("     ", titles), plain, myBrush, 50, 26)
 
             GetFontColor(NotesText, myBrush)
             DrawLines(g, {txtNotesA1, txtNotesA2, txtNotesA3}, plain, myBrush, 50, 38)
@@ -887,7 +887,7 @@ Partial Public Class Form1
                     GetColor(SpaceLines, myPen)
                     g.DrawLine(myPen, x, YBase - 90, x, YBase)
                     GetFontColor(SpaceNumbers, myBrush)
-                    g.DrawString(CStr(i + 1), small, myBrush, x - 3, YBase - 110)
+                    DrawText(g, CStr(i + 1), small, myBrush, x - 3, YBase - 110)
                     GetFontColor(TextNumbers, myBrush)
                     DrawVertical(g, SpaceFields()(i).Text, small, myBrush, x + 4, YBase + 2)
                 End If
@@ -907,9 +907,9 @@ Partial Public Class Form1
                     GetColor(DepthLines, myPen)
                     g.DrawLine(myPen, X0 - 10, y, xEnd, y)
                     GetFontColor(DepthNumbers, myBrush)
-                    g.DrawString(DepthNumberFields()(i).Text, small, myBrush, xEnd + 10 + (i Mod 2) * 10, y - 3)
+                    DrawText(g, DepthNumberFields()(i).Text, small, myBrush, xEnd + 10 + (i Mod 2) * 10, y - 3)
                     GetFontColor(TextNumbers, myBrush)
-                    g.DrawString(DepthFields()(i).Text, small, myBrush, 42 + (i Mod 2) * 13, y - 3)
+                    DrawText(g, DepthFields()(i).Text, small, myBrush, 42 + (i Mod 2) * 13, y - 3)
                 End If
             Next
             If ys.Count > 1 Then
@@ -921,7 +921,7 @@ Partial Public Class Form1
             If MicrometerToolStripMenuItem.Checked Then
                 For i As Integer = 0 To 380
                     g.DrawLine(Pens.Black, X0 + i, 60, X0 + i, If(i Mod 5 = 0, 66, 63))
-                    If i Mod 10 = 0 Then g.DrawString(Format(i / 100, "0.0"), small, Brushes.Black, X0 + i - 4, 67)
+                    If i Mod 10 = 0 Then DrawText(g, Format(i / 100, "0.0"), small, Brushes.Black, X0 + i - 4, 67)
                 Next
             End If
         End Using
@@ -934,13 +934,24 @@ Partial Public Class Form1
         Dim state As Drawing2D.GraphicsState = g.Save()
         g.TranslateTransform(x, y)
         g.RotateTransform(90)
-        g.DrawString(text, myFont, myBrush, 0, 0)
+        DrawText(g, text, myFont, myBrush, 0, 0)
         g.Restore(state)
+    End Sub
+
+    ''' <summary>
+    ''' Draws text as a shape in the card's units, so that it stands where the lines do on the
+    ''' screen and on paper alike (Mono's printer places drawn strings in points).
+    ''' </summary>
+    Private Sub DrawText(ByVal g As Graphics, ByVal text As String, ByVal myFont As Font, ByVal myBrush As Brush, ByVal x As Single, ByVal y As Single)
+        Using path As New Drawing2D.GraphicsPath()
+            path.AddString(text, myFont.FontFamily, myFont.Style, myFont.SizeInPoints * 100 / 72, New PointF(x, y), StringFormat.GenericDefault)
+            g.FillPath(myBrush, path)
+        End Using
     End Sub
 
     Private Sub DrawLines(ByVal g As Graphics, ByVal fields() As TextBox, ByVal myFont As Font, ByVal myBrush As Brush, ByVal x As Single, ByVal y As Single)
         For i As Integer = 0 To fields.Length - 1
-            g.DrawString(fields(i).Text, myFont, myBrush, x, y + i * 8)
+            DrawText(g, fields(i).Text, myFont, myBrush, x, y + i * 8)
         Next
     End Sub
 

@@ -80,6 +80,21 @@ Public Class DrawingTests
     End Sub
 
     <Fact>
+    Public Sub CalibrationMovesAndScalesTheCard()
+        Ui.Run(Sub()
+                   Using dialogs As New Dialogs()
+                       Dim main As Form1 = WindowWithCard()
+                       main.ComboBox1.SelectedItem = "Black"
+                       main.NumericUpDown3.Value = 10
+                       Assert.Equal(Color.Black.ToArgb(), Ink(PrintedPage(main), 110, 155, New Size(1, 0)).ToArgb())
+                       main.NumericUpDown1.Value = 50
+                       Assert.Equal(Color.Black.ToArgb(), Ink(PrintedPage(main), 60, 155, New Size(1, 0)).ToArgb()) ' (80 + 20) / 2 + 10
+                       main.Close()
+                   End Using
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub PrintedCardInEvaluationCarriesTheDemoMark()
         Ui.Run(Sub()
                    Using dialogs As New Dialogs()

@@ -21,7 +21,7 @@ Public Class StartTests
                        Dim window As Form1 = main
                        Assert.True(window.LabDemoMode.Visible)
                        Assert.True(window.BtnBuyNow.Visible)
-                       Assert.DoesNotContain(dialogs.Messages, Function(m) m.Contains("rror"))
+                       Assert.All(dialogs.Messages, Sub(m) Assert.Contains("successfully installed", m)) ' a first run's only message
                        main.Close()
                    End Using
                End Sub)

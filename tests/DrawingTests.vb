@@ -69,6 +69,9 @@ Public Class DrawingTests
                        Assert.Equal(Color.Green.ToArgb(), Ink(page, 300, 5, New Size(0, 1)).ToArgb()) ' outline
                        Assert.Equal(Color.Green.ToArgb(), Ink(page, 100, 155, New Size(1, 0)).ToArgb())
                        Assert.Equal(Color.White.ToArgb(), page.GetPixel(85, 62).ToArgb())
+                       main.ComboBox1.SelectedItem = "Rainbow"
+                       main.ListBox1.SelectedItem = "General text"
+                       Assert.Equal("Purple", main.ListBox3.SelectedItem)
 
                        main.MicrometerToolStripMenuItem.PerformClick()
                        page = PrintedPage(main)

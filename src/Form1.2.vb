@@ -879,17 +879,18 @@ Partial Public Class Form1
             DrawLines(g, {txtSpecialNotes1, txtSpecialNotes2, txtSpecialNotes3}, plain, myBrush, 50, 224)
 
             ' The spaces: a line each, its number above and its value below
+            Dim spaces() As TextBox = SpaceFields()
             Dim xs As New List(Of Single)
-            For i As Integer = 0 To 9
-                If IsNumeric(SpaceFields()(i).Text) Then
-                    Dim x As Single = X0 + Val(SpaceFields()(i).Text) * 100
+            For i As Integer = 0 To spaces.Length - 1
+                If IsNumeric(spaces(i).Text) Then
+                    Dim x As Single = X0 + Val(spaces(i).Text) * 100
                     xs.Add(x)
                     GetColor(SpaceLines, myPen)
                     g.DrawLine(myPen, x, YBase - 90, x, YBase)
                     GetFontColor(SpaceNumbers, myBrush)
                     DrawText(g, CStr(i + 1), small, myBrush, x - 3, YBase - 110)
                     GetFontColor(TextNumbers, myBrush)
-                    DrawVertical(g, SpaceFields()(i).Text, small, myBrush, x + 4, YBase + 2)
+                    DrawVertical(g, spaces(i).Text, small, myBrush, x + 4, YBase + 2)
                 End If
             Next
             If xs.Count > 1 Then
@@ -899,17 +900,18 @@ Partial Public Class Form1
 
             ' The depths: a line each across the spaces, its value left and its number right
             Dim xEnd As Single = Math.Min(If(xs.Count > 0, xs.Max + 15, X0 + 100), 300)
+            Dim depths() As TextBox = DepthFields(), numbers() As TextBox = DepthNumberFields()
             Dim ys As New List(Of Single)
-            For i As Integer = 0 To 10
-                If IsNumeric(DepthFields()(i).Text) Then
-                    Dim y As Single = YBase - Val(DepthFields()(i).Text) * 100
+            For i As Integer = 0 To depths.Length - 1
+                If IsNumeric(depths(i).Text) Then
+                    Dim y As Single = YBase - Val(depths(i).Text) * 100
                     ys.Add(y)
                     GetColor(DepthLines, myPen)
                     g.DrawLine(myPen, X0 - 10, y, xEnd, y)
                     GetFontColor(DepthNumbers, myBrush)
-                    DrawText(g, DepthNumberFields()(i).Text, small, myBrush, xEnd + 10 + (i Mod 2) * 10, y - 3)
+                    DrawText(g, numbers(i).Text, small, myBrush, xEnd + 10 + (i Mod 2) * 10, y - 3)
                     GetFontColor(TextNumbers, myBrush)
-                    DrawText(g, DepthFields()(i).Text, small, myBrush, 42 + (i Mod 2) * 13, y - 3)
+                    DrawText(g, depths(i).Text, small, myBrush, 42 + (i Mod 2) * 13, y - 3)
                 End If
             Next
             If ys.Count > 1 Then

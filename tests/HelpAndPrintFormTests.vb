@@ -34,17 +34,25 @@ Public Class HelpAndPrintFormTests
     End Sub
 
     <Fact>
-    Public Sub ViewCardPrintButtonPrintsTheWindowThroughPrintForm()
+    Public Sub ViewCardPrintButtonPrintsTheWindowsDrawing()
         Ui.Run(Sub()
-                   Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName() & ".ps")
-                   Dim view As New frmViewCard()
-                   view.Show()
-                   view.PrintForm1.PrintAction = PrintAction.PrintToFile
-                   view.PrintForm1.PrintFileName = file
-                   view.PrintButton.PerformClick()
-                   Assert.False(view.PrintButton.Visible)
-                   Assert.StartsWith("%!PS", IO.File.ReadAllText(file))
-                   view.Close()
+                   Using dialogs As New Dialogs()
+                       Dim view As New frmViewCard()
+                       view.Show()
+                       view.PrintForm1.PrintAction = PrintAction.PrintToPreview
+                       view.PrintButton.PerformClick()
+                       Assert.False(view.PrintButton.Visible)
+                       Dim red As Integer = 0, blue As Integer = 0
+                       For x As Integer = 0 To dialogs.Page.Width - 1
+                           For y As Integer = 0 To dialogs.Page.Height - 1
+                               Dim c As Color = dialogs.Page.GetPixel(x, y)
+                               If c.R > 200 AndAlso c.G < 80 AndAlso c.B < 80 Then red += 1
+                               If c.B > 200 AndAlso c.R < 80 AndAlso c.G < 80 Then blue += 1
+                           Next
+                       Next
+                       Assert.True(red > 300 AndAlso blue > 300, red & " red, " & blue & " blue pixels")
+                       view.Close()
+                   End Using
                End Sub)
     End Sub
 End Class

@@ -57,13 +57,15 @@ End Module
 
 ''' <summary>
 ''' Answers the program's modal dialogs while it lives: a message box with Answer, keeping its
-''' text in Messages; a file dialog by typing FileName and pressing its default button.
+''' text in Messages; a file dialog by typing FileName and pressing its default button; a print
+''' preview by printing its document's first page to Page and closing it.
 ''' </summary>
 Friend NotInheritable Class Dialogs
     Implements IDisposable
     Public ReadOnly Messages As New List(Of String)
     Public Answer As DialogResult = DialogResult.OK
     Public FileName As String
+    Public Page As Bitmap
     Private WithEvents Ticker As New Windows.Forms.Timer With {.Interval = 30, .Enabled = True}
 
     Private Sub Ticker_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Ticker.Tick
@@ -75,6 +77,13 @@ Friend NotInheritable Class Dialogs
             ElseIf FileName IsNot Nothing Then
                 NameBox(dialog).Text = FileName
                 CType(dialog.AcceptButton, Button).PerformClick()
+            ElseIf TypeOf dialog Is PrintPreviewDialog Then
+                Dim document As Printing.PrintDocument = CType(dialog, PrintPreviewDialog).Document
+                Dim preview As New Printing.PreviewPrintController()
+                document.PrintController = preview
+                document.Print()
+                Page = CType(preview.GetPreviewPageInfo()(0).Image, Bitmap)
+                dialog.Close()
             End If
         Next
     End Sub

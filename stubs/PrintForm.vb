@@ -46,7 +46,7 @@ Namespace Microsoft.VisualBasic.PowerPacks.Printing
         End Sub
 
         ' Draws the visible children of a control over the form's image, the bottom of the z-order
-        ' first, each where it stands in the client area: DrawToBitmap draws one control alone.
+        ' first, each where it stands in the client area: Mono's DrawToBitmap draws one control alone.
         Private Sub DrawChildren(ByVal parent As Control, ByVal graphics As Graphics)
             For Each child As Control In parent.Controls.Cast(Of Control)().Reverse()
                 If child.Visible AndAlso child.Width > 0 AndAlso child.Height > 0 Then

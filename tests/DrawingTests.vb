@@ -1,5 +1,3 @@
-Imports System.Drawing.Printing
-
 ''' <summary>
 ''' The card as printed: each pixel of a previewed page is a hundredth of an inch, the card's own
 ''' unit, so a space at .200" from the shoulder (80) lies in column 100.
@@ -17,13 +15,6 @@ Public Class DrawingTests
         main.TextBox12.Text = ".200"
         main.TabControl2.SelectedTab = main.TabPage10
         Return main
-    End Function
-
-    Private Shared Function PrintedPage(ByVal main As Form1) As Bitmap
-        Dim preview As New PreviewPrintController()
-        main.PrintDocument1.PrintController = preview
-        main.PrintDocument1.Print()
-        Return CType(preview.GetPreviewPageInfo()(0).Image, Bitmap)
     End Function
 
     ''' <summary>The colour of the first ink within a pixel of (x, y), across a line, or White.</summary>
@@ -46,7 +37,7 @@ Public Class DrawingTests
                        main.ListBox3.SelectedItem = "Blue"
                        Assert.Same(main.TabPage2, main.TabControl1.SelectedTab)
 
-                       Dim page As Bitmap = PrintedPage(main)
+                       Dim page As Bitmap = PrintedPage(main.PrintDocument1)
                        Dim across As New Size(1, 0), down As New Size(0, 1)
                        Assert.Equal(Color.Red.ToArgb(), Ink(page, 100, 155, across).ToArgb())
                        Assert.Equal(Color.Red.ToArgb(), Ink(page, 120, 155, across).ToArgb())
@@ -65,7 +56,7 @@ Public Class DrawingTests
                    Using dialogs As New Dialogs()
                        Dim main As Form1 = WindowWithCard()
                        main.ComboBox1.SelectedItem = "Greens"
-                       Dim page As Bitmap = PrintedPage(main)
+                       Dim page As Bitmap = PrintedPage(main.PrintDocument1)
                        Assert.Equal(Color.Green.ToArgb(), Ink(page, 300, 5, New Size(0, 1)).ToArgb()) ' outline
                        Assert.Equal(Color.Green.ToArgb(), Ink(page, 100, 155, New Size(1, 0)).ToArgb())
                        Assert.Equal(Color.White.ToArgb(), page.GetPixel(85, 62).ToArgb())
@@ -74,7 +65,7 @@ Public Class DrawingTests
                        Assert.Equal("Purple", main.ListBox3.SelectedItem)
 
                        main.MicrometerToolStripMenuItem.PerformClick()
-                       page = PrintedPage(main)
+                       page = PrintedPage(main.PrintDocument1)
                        Assert.Equal(Color.Black.ToArgb(), Ink(page, 85, 62, New Size(1, 0)).ToArgb()) ' the .050" tick
                        main.MicrometerToolStripMenuItem.PerformClick()
                        main.Close()
@@ -89,9 +80,9 @@ Public Class DrawingTests
                        Dim main As Form1 = WindowWithCard()
                        main.ComboBox1.SelectedItem = "Black"
                        main.NumericUpDown3.Value = 10
-                       Assert.Equal(Color.Black.ToArgb(), Ink(PrintedPage(main), 110, 155, New Size(1, 0)).ToArgb())
+                       Assert.Equal(Color.Black.ToArgb(), Ink(PrintedPage(main.PrintDocument1), 110, 155, New Size(1, 0)).ToArgb())
                        main.NumericUpDown1.Value = 50
-                       Assert.Equal(Color.Black.ToArgb(), Ink(PrintedPage(main), 60, 155, New Size(1, 0)).ToArgb()) ' (80 + 20) / 2 + 10
+                       Assert.Equal(Color.Black.ToArgb(), Ink(PrintedPage(main.PrintDocument1), 60, 155, New Size(1, 0)).ToArgb()) ' (80 + 20) / 2 + 10
                        main.Close()
                    End Using
                End Sub)
@@ -103,7 +94,7 @@ Public Class DrawingTests
                    Using dialogs As New Dialogs()
                        Dim main As Form1 = WindowWithCard()
                        main.ComboBox1.SelectedItem = "Black"
-                       Dim page As Bitmap = PrintedPage(main)
+                       Dim page As Bitmap = PrintedPage(main.PrintDocument1)
                        Dim red As Integer = 0
                        For x As Integer = 60 To 460
                            For y As Integer = 110 To 150

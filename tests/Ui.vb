@@ -53,6 +53,14 @@ Friend Module Ui
         Application.DoEvents()
         Return main
     End Function
+
+    ''' <summary>Prints a document through a preview and gives its first page.</summary>
+    Public Function PrintedPage(ByVal document As Printing.PrintDocument) As Bitmap
+        Dim preview As New Printing.PreviewPrintController()
+        document.PrintController = preview
+        document.Print()
+        Return CType(preview.GetPreviewPageInfo()(0).Image, Bitmap)
+    End Function
 End Module
 
 ''' <summary>
@@ -74,16 +82,12 @@ Friend NotInheritable Class Dialogs
             If text IsNot Nothing Then
                 Messages.Add(CStr(text.GetValue(dialog)))
                 dialog.DialogResult = Answer
+            ElseIf TypeOf dialog Is PrintPreviewDialog Then
+                Page = Ui.PrintedPage(CType(dialog, PrintPreviewDialog).Document)
+                dialog.Close()
             ElseIf FileName IsNot Nothing Then
                 NameBox(dialog).Text = FileName
                 CType(dialog.AcceptButton, Button).PerformClick()
-            ElseIf TypeOf dialog Is PrintPreviewDialog Then
-                Dim document As Printing.PrintDocument = CType(dialog, PrintPreviewDialog).Document
-                Dim preview As New Printing.PreviewPrintController()
-                document.PrintController = preview
-                document.Print()
-                Page = CType(preview.GetPreviewPageInfo()(0).Image, Bitmap)
-                dialog.Close()
             End If
         Next
     End Sub

@@ -427,9 +427,9 @@ Partial Public Class Form1
         frmOptions.FolderBrowserDialog1.Description = "Choose a path"
         frmOptions.FolderBrowserDialog1.ShowDialog()
         sDefaultFolder = frmOptions.FolderBrowserDialog1.SelectedPath
-        ' The path is saved whatever the dialog result. On cancel, SelectedPath keeps its earlier
-        ' value.
-        SaveSetting(My.Settings.MyAppName, "Startup", "DefaultFolder", sDefaultFolder)
+        ' On cancel, SelectedPath keeps its earlier value, and is empty before any choice: an empty
+        ' path leaves the stored folder as it is.
+        If sDefaultFolder > "" Then SaveSetting(My.Settings.MyAppName, "Startup", "DefaultFolder", sDefaultFolder)
 
         ' A string comparison with "" is true for any non-empty path, so the list is refilled only
         ' when a folder is known.

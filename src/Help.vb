@@ -4,11 +4,12 @@ Public Class Help
     ''' Stores the window bounds for Help_Load to restore next time.
     ''' </summary>
     Private Sub Help_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        'Save Position for Next Startup
-        SaveSetting(My.Settings.MyAppName, "Startup", "HelpStartupTop", Me.Top)
-        SaveSetting(My.Settings.MyAppName, "Startup", "HelpStartupLeft", Me.Left)
-        SaveSetting(My.Settings.MyAppName, "Startup", "HelpStartupWidth", Me.Width)
-        SaveSetting(My.Settings.MyAppName, "Startup", "HelpStartupHeight", Me.Height)
+        'Save Position for Next Startup, the normal one when minimized or maximized
+        Dim bounds As Rectangle = If(Me.WindowState = FormWindowState.Normal, Me.Bounds, Me.RestoreBounds)
+        SaveSetting(My.Settings.MyAppName, "Startup", "HelpStartupTop", bounds.Top)
+        SaveSetting(My.Settings.MyAppName, "Startup", "HelpStartupLeft", bounds.Left)
+        SaveSetting(My.Settings.MyAppName, "Startup", "HelpStartupWidth", bounds.Width)
+        SaveSetting(My.Settings.MyAppName, "Startup", "HelpStartupHeight", bounds.Height)
     End Sub
 
     ''' <summary>

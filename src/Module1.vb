@@ -91,18 +91,17 @@ Module Module1
         'Change default Extension of card files from .txt to .crd 
         Dim strNewExtension As String = "crd"
         Dim strNewName As String
-        ' A rename throws if a .crd file of that name already exists; the loop then stops and no
-        ' default folder is saved.
+        ' A .crd file of that name already there is replaced by the default card; a failure stops
+        ' the loop and no default folder is saved.
         Try
             ' Loop through all the text files in target
             For Each myFile As IO.FileInfo In myFolder.GetFiles("*.txt")
                 ' get each file's name and change the extension
                 Dim strStudentFileName As String = myFile.Name
-                ' For example, "card1.txt" becomes "card1.crd"; RenameFile takes only the new
-                ' name, not a path.
+                ' For example, "card1.txt" becomes "card1.crd".
                 strNewName = IO.Path.ChangeExtension(strStudentFileName, strNewExtension)
                 ' Now rename the files with the new extension
-                My.Computer.FileSystem.RenameFile(targetDirectory & strStudentFileName, strNewName)
+                My.Computer.FileSystem.MoveFile(targetDirectory & strStudentFileName, targetDirectory & strNewName, True)
             Next myFile
         Catch ex As Exception
             MessageBox.Show(ErrorToString(), "Error message... ", MessageBoxButtons.OK, MessageBoxIcon.Error)

@@ -81,12 +81,10 @@ Public Class frmOptions
         Try
             For Each fname In srcFiles.GetFiles("*.txt")
                 txtname = fname.Name
-                ' For example, Card1.txt becomes Card1.crd; RenameFile takes this bare name, not a
-                ' path.
+                ' For example, Card1.txt becomes Card1.crd.
                 crdname = Path.ChangeExtension(txtname, fileext)
-                ' An existing file with the new name makes this throw, leaving earlier files
-                ' already renamed.
-                My.Computer.FileSystem.RenameFile(dstFolder + txtname, crdname)
+                ' An existing card of the new name is replaced by the default one.
+                My.Computer.FileSystem.MoveFile(dstFolder + txtname, dstFolder + crdname, True)
             Next
         Catch ex As Exception
             MessageBox.Show(ErrorToString(), "Error message... ", MessageBoxButtons.OK, MessageBoxIcon.Error)

@@ -22,9 +22,11 @@ Public Class frmViewCard
 
         '' draw the strings
         '' first string
-        graphicsObj.DrawString("This is my Create-a-Card Title1", New Font("Arial", 8), Brushes.Red, New PointF(30.0F, 30.0F))
-        '' draw second string
-        graphicsObj.DrawString("This is my Cutter Title", New Font("Arial", 8), Brushes.Blue, New PointF(30.0F, 45.0F))
+        Using titleFont As New Font("Arial", 8)
+            graphicsObj.DrawString("This is my Create-a-Card Title1", titleFont, Brushes.Red, New PointF(30.0F, 30.0F))
+            '' draw second string
+            graphicsObj.DrawString("This is my Cutter Title", titleFont, Brushes.Blue, New PointF(30.0F, 45.0F))
+        End Using
 
         '' draws the first rectangle
         graphicsObj.DrawRectangle(Pens.Red, 10, 10, 398, 507)
@@ -51,6 +53,7 @@ Public Class frmViewCard
         PrintForm1.Form = Me
         PrintButton.Visible = False
         PrintForm1.Print()
+        PrintButton.Visible = True
     End Sub
 
 End Class

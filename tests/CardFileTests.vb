@@ -18,6 +18,21 @@ Public Class CardFileTests
                        Assert.Equal(".301", main.TextBox2.Text)
                        Assert.Equal("57", main.txtCardNumber.Text)
                        main.Close()
+
+                       ' The cards are there already: a start with no stored folder, then Restore
+                       Dim folder As String = CardFolder()
+                       DeleteSetting("Create-A-Card", "Startup", "DefaultFolder")
+                       dialogs.Messages.Clear()
+                       StartForm1().Close()
+                       Dim options As New frmOptions()
+                       options.Show()
+                       options.Button2.Visible = True
+                       options.Button2.PerformClick()
+                       options.Close()
+                       Assert.Equal(folder, CardFolder())
+                       Assert.Equal({"12.crd", "57.crd", "88.crd"}, IO.Directory.GetFiles(folder).Select(AddressOf IO.Path.GetFileName).OrderBy(Function(n) n))
+                       Assert.Contains(dialogs.Messages, Function(m) m.Contains("Code Cards have been successfully installed"))
+                       Assert.Contains(dialogs.Messages, Function(m) m.Contains("Card files have been successfully installed"))
                    End Using
                End Sub)
     End Sub
@@ -126,6 +141,9 @@ Public Class CardFileTests
                        main.DeleteCard.PerformClick()
                        Assert.False(IO.File.Exists(IO.Path.Combine(folder, "57.crd")))
                        Assert.Equal({"12"}, main.ListBox2.Items.Cast(Of String))
+                       dialogs.Answer = DialogResult.Cancel
+                       main.Button2.PerformClick() ' Change folder, then Cancel
+                       Assert.Equal(folder, CardFolder())
 
                        main.BrowseCards.PerformClick()
                        Assert.False(main.gpBrowse.Visible)

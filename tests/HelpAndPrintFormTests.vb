@@ -41,7 +41,7 @@ Public Class HelpAndPrintFormTests
                        view.Show()
                        view.PrintForm1.PrintAction = PrintAction.PrintToPreview
                        view.PrintButton.PerformClick()
-                       Assert.False(view.PrintButton.Visible)
+                       Assert.True(view.PrintButton.Visible) ' again, for the next print
                        Dim red As Integer = 0, blue As Integer = 0
                        For x As Integer = 0 To dialogs.Page.Width - 1
                            For y As Integer = 0 To dialogs.Page.Height - 1

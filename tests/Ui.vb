@@ -65,8 +65,8 @@ End Module
 
 ''' <summary>
 ''' Answers the program's modal dialogs while it lives: a message box with Answer, keeping its
-''' text in Messages; a file dialog by typing FileName and pressing its default button; a print
-''' preview by printing its document's first page to Page and closing it.
+''' text in Messages; a print preview by printing its document's first page to Page and closing
+''' it; a file dialog by typing FileName and pressing its default button, or else with Answer.
 ''' </summary>
 Friend NotInheritable Class Dialogs
     Implements IDisposable
@@ -88,6 +88,8 @@ Friend NotInheritable Class Dialogs
             ElseIf FileName IsNot Nothing Then
                 NameBox(dialog).Text = FileName
                 CType(dialog.AcceptButton, Button).PerformClick()
+            Else
+                dialog.DialogResult = Answer
             End If
         Next
     End Sub

@@ -36,7 +36,7 @@ Partial Public Class Form1
         Me.OpenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.toolStripSeparator7 = New System.Windows.Forms.ToolStripSeparator()
         Me.SaveToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.SaveCardAToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.SaveCardAsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.toolStripSeparator8 = New System.Windows.Forms.ToolStripSeparator()
         Me.PrintToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.PrintPreviewToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -52,7 +52,7 @@ Partial Public Class Form1
         Me.DemoDataToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ContentsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.toolStripSeparator12 = New System.Windows.Forms.ToolStripSeparator()
-        Me.GetSToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.GetSupportToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator10 = New System.Windows.Forms.ToolStripSeparator()
         Me.EnterLicenseKeyToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -252,7 +252,7 @@ Partial Public Class Form1
         '
         'FileToolStripMenuItem1
         '
-        Me.FileToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NewToolStripMenuItem, Me.OpenToolStripMenuItem, Me.toolStripSeparator7, Me.SaveToolStripMenuItem, Me.SaveCardAToolStripMenuItem, Me.toolStripSeparator8, Me.PrintToolStripMenuItem1, Me.PrintPreviewToolStripMenuItem, Me.toolStripSeparator9, Me.ExitToolStripMenuItem1})
+        Me.FileToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NewToolStripMenuItem, Me.OpenToolStripMenuItem, Me.toolStripSeparator7, Me.SaveToolStripMenuItem, Me.SaveCardAsToolStripMenuItem, Me.toolStripSeparator8, Me.PrintToolStripMenuItem1, Me.PrintPreviewToolStripMenuItem, Me.toolStripSeparator9, Me.ExitToolStripMenuItem1})
         Me.FileToolStripMenuItem1.Name = "FileToolStripMenuItem1"
         Me.FileToolStripMenuItem1.Text = "&File"
         Me.NewToolStripMenuItem.Name = "NewToolStripMenuItem"
@@ -261,8 +261,8 @@ Partial Public Class Form1
         Me.OpenToolStripMenuItem.Text = "&Open"
         Me.SaveToolStripMenuItem.Name = "SaveToolStripMenuItem"
         Me.SaveToolStripMenuItem.Text = "&Save"
-        Me.SaveCardAToolStripMenuItem.Name = "SaveCardAToolStripMenuItem"
-        Me.SaveCardAToolStripMenuItem.Text = "Save Card &As"
+        Me.SaveCardAsToolStripMenuItem.Name = "SaveCardAsToolStripMenuItem"
+        Me.SaveCardAsToolStripMenuItem.Text = "Save Card &As"
         Me.PrintToolStripMenuItem1.Name = "PrintToolStripMenuItem1"
         Me.PrintToolStripMenuItem1.Text = "&Print"
         Me.PrintPreviewToolStripMenuItem.Name = "PrintPreviewToolStripMenuItem"
@@ -296,13 +296,13 @@ Partial Public Class Form1
         '
         'HelpToolStripMenuItem2
         '
-        Me.HelpToolStripMenuItem2.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ContentsToolStripMenuItem, Me.toolStripSeparator12, Me.GetSToolStripMenuItem, Me.ToolStripMenuItem1, Me.ToolStripSeparator10, Me.EnterLicenseKeyToolStripMenuItem, Me.ToolStripSeparator4, Me.AboutToolStripMenuItem})
+        Me.HelpToolStripMenuItem2.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ContentsToolStripMenuItem, Me.toolStripSeparator12, Me.GetSupportToolStripMenuItem, Me.ToolStripMenuItem1, Me.ToolStripSeparator10, Me.EnterLicenseKeyToolStripMenuItem, Me.ToolStripSeparator4, Me.AboutToolStripMenuItem})
         Me.HelpToolStripMenuItem2.Name = "HelpToolStripMenuItem2"
         Me.HelpToolStripMenuItem2.Text = "&Help"
         Me.ContentsToolStripMenuItem.Name = "ContentsToolStripMenuItem"
         Me.ContentsToolStripMenuItem.Text = "&Contents"
-        Me.GetSToolStripMenuItem.Name = "GetSToolStripMenuItem"
-        Me.GetSToolStripMenuItem.Text = "Get &Support"
+        Me.GetSupportToolStripMenuItem.Name = "GetSupportToolStripMenuItem"
+        Me.GetSupportToolStripMenuItem.Text = "Get &Support"
         Me.ToolStripMenuItem1.Name = "ToolStripMenuItem1"
         Me.ToolStripMenuItem1.Text = "&Home page"
         Me.EnterLicenseKeyToolStripMenuItem.Name = "EnterLicenseKeyToolStripMenuItem"
@@ -1885,13 +1885,13 @@ Partial Public Class Form1
     Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents PictureBox5 As System.Windows.Forms.PictureBox
     Friend WithEvents ToolStripSeparator10 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents GetSToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GetSupportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents GroupBox14 As System.Windows.Forms.GroupBox
     Friend WithEvents Button12 As System.Windows.Forms.Button
     Friend WithEvents Button11 As System.Windows.Forms.Button
     Friend WithEvents Button10 As System.Windows.Forms.Button
     Friend WithEvents Label31 As System.Windows.Forms.Label
-    Friend WithEvents SaveCardAToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SaveCardAsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Label34 As System.Windows.Forms.Label
     Friend WithEvents Label33 As System.Windows.Forms.Label
     Friend WithEvents Label32 As System.Windows.Forms.Label

@@ -58,7 +58,7 @@ Partial Public Class Form1
         End Select
     End Sub
 
-    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSaveColors.Click
+    Private Sub btnSaveColors_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSaveColors.Click
 
         ' save the colors in the registry
         Try
@@ -225,7 +225,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub Button5_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         Dim sPath As String
         ' Unlike the demo-data menu item, this loads the same file without checking the result
         ' before drawing.
@@ -417,7 +417,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub OptionsToolStripMenuItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OptionsToolStripMenuItem.Click
+    Private Sub OptionsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OptionsToolStripMenuItem.Click
         frmOptions.ShowDialog()
     End Sub
 
@@ -448,7 +448,7 @@ Partial Public Class Form1
         Process.Start("https://vendor.example/")
     End Sub
 
-    Private Sub GetSToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GetSToolStripMenuItem.Click
+    Private Sub GetSupportToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GetSupportToolStripMenuItem.Click
         'On the toolstrip Help menu there is a link " Get support "
         Process.Start("http://www.vendor.example/help/support_a1.htm")
 
@@ -485,7 +485,7 @@ Partial Public Class Form1
         If TabControl1.SelectedIndex.ToString = "0" Then PictureBox2.Visible = False
     End Sub
 
-    Private Sub SaveCardAToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveCardAToolStripMenuItem.Click
+    Private Sub SaveCardAsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveCardAsToolStripMenuItem.Click
         SaveCard()
     End Sub
 

@@ -51,7 +51,7 @@ Public Class CardFileTests
                        Assert.True(main.SaveToolStripButton.Enabled) ' the cutter changed
 
                        dialogs.FileName = IO.Path.Combine(Cards.NewFolder(), "typed.crd")
-                       main.SaveCardAToolStripMenuItem.PerformClick()
+                       main.SaveCardAsToolStripMenuItem.PerformClick()
                        Assert.False(main.SaveToolStripButton.Enabled)
                        main.NewToolStripButton.PerformClick()
                        Assert.All(boxes, Sub(box) Assert.Equal("", box.Text))

@@ -97,11 +97,11 @@ Module Module1
             ' Loop through all the text files in target
             For Each myFile As IO.FileInfo In myFolder.GetFiles("*.txt")
                 ' get each file's name and change the extension
-                Dim strStudentFileName As String = myFile.Name
+                Dim strOldName As String = myFile.Name
                 ' For example, "card1.txt" becomes "card1.crd".
-                strNewName = IO.Path.ChangeExtension(strStudentFileName, strNewExtension)
+                strNewName = IO.Path.ChangeExtension(strOldName, strNewExtension)
                 ' Now rename the files with the new extension
-                My.Computer.FileSystem.MoveFile(targetDirectory & strStudentFileName, targetDirectory & strNewName, True)
+                My.Computer.FileSystem.MoveFile(targetDirectory & strOldName, targetDirectory & strNewName, True)
             Next myFile
         Catch ex As Exception
             MessageBox.Show(ErrorToString(), "Error message... ", MessageBoxButtons.OK, MessageBoxIcon.Error)

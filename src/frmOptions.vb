@@ -71,7 +71,7 @@ Public Class frmOptions
             Exit Sub
         End Try
 
-        Dim srcFiles As IO.DirectoryInfo = New IO.DirectoryInfo(dstFolder)
+        Dim dstFiles As IO.DirectoryInfo = New IO.DirectoryInfo(dstFolder)
 
 
         Dim fname As IO.FileInfo
@@ -79,7 +79,7 @@ Public Class frmOptions
         Dim txtname As String
         Dim crdname As String
         Try
-            For Each fname In srcFiles.GetFiles("*.txt")
+            For Each fname In dstFiles.GetFiles("*.txt")
                 txtname = fname.Name
                 ' For example, Card1.txt becomes Card1.crd.
                 crdname = Path.ChangeExtension(txtname, fileext)

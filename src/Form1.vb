@@ -193,7 +193,7 @@ Partial Public Class Form1
         FontDialog1.ShowColor = True
 
         If FontDialog1.ShowDialog <> System.Windows.Forms.DialogResult.Cancel Then
-            TextFont = FontDialog1.Font.Name.ToString
+            TextFont = FontDialog1.Font.Name
             ' Color.ToString gives text in the form "Color [Red]", not a bare name like the other
             ' color fields hold.
             TextFontColor = FontDialog1.Color.ToString
@@ -204,17 +204,15 @@ Partial Public Class Form1
     Private Sub DemoDataToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles DemoDataToolStripMenuItem.Click
         'Fill in all of the information for the first card in the directory
         Dim sPath As String
-        Dim sTemp As String
 
         ' With no default folder stored, the path becomes "\57.crd" at the root of the current
         ' drive.
         sPath = GetSetting(My.Settings.MyAppName, "Startup", "DefaultFolder", "") & "\57.crd"
 
         OpenMyCard(sPath)
-        sTemp = TextBox2.Text
         ' After loading, TextBox2 must hold exactly this text. Anything else is treated as a
         ' failed load and the card is not redrawn.
-        If sTemp <> ".301" Then
+        If TextBox2.Text <> ".301" Then
             MessageBox.Show("Something went wrong")
             Exit Sub
         End If
@@ -482,7 +480,7 @@ Partial Public Class Form1
 
     Private Sub TabControl1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabControl1.SelectedIndexChanged
         ' Index 0 is the input tab, and the preview picture is hidden there.
-        If TabControl1.SelectedIndex.ToString = "0" Then PictureBox2.Visible = False
+        If TabControl1.SelectedIndex = 0 Then PictureBox2.Visible = False
     End Sub
 
     Private Sub SaveCardAsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveCardAsToolStripMenuItem.Click

@@ -51,7 +51,6 @@ Public Class frmViewCard
         ' Hidden first so the button does not appear in the printed image of the window.
         PrintButton.Visible = False
         PrintForm1.Form = Me
-        PrintButton.Visible = False
         PrintForm1.Print()
         PrintButton.Visible = True
     End Sub

@@ -66,7 +66,8 @@ End Module
 ''' <summary>
 ''' Answers the program's modal dialogs while it lives: a message box with Answer, keeping its
 ''' text in Messages; a print preview by printing its document's first page to Page and closing
-''' it; a file dialog by typing FileName and pressing its default button, or else with Answer.
+''' it, a failure to print being thrown when it is disposed; a file dialog by typing FileName and
+''' pressing its default button, or else with Answer.
 ''' </summary>
 Friend NotInheritable Class Dialogs
     Implements IDisposable
@@ -74,6 +75,7 @@ Friend NotInheritable Class Dialogs
     Public Answer As DialogResult = DialogResult.OK
     Public FileName As String
     Public Page As Bitmap
+    Private Failure As Exception
     Private WithEvents Ticker As New Windows.Forms.Timer With {.Interval = 30, .Enabled = True}
 
     Private Sub Ticker_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Ticker.Tick
@@ -83,7 +85,12 @@ Friend NotInheritable Class Dialogs
                 Messages.Add(CStr(text.GetValue(dialog)))
                 dialog.DialogResult = Answer
             ElseIf TypeOf dialog Is PrintPreviewDialog Then
-                Page = Ui.PrintedPage(CType(dialog, PrintPreviewDialog).Document)
+                ' Nothing may leave the dialog's loop: Mono would keep the dialog as the thread's form.
+                Try
+                    Page = Ui.PrintedPage(CType(dialog, PrintPreviewDialog).Document)
+                Catch ex As Exception
+                    Failure = ex
+                End Try
                 dialog.Close()
             ElseIf FileName IsNot Nothing Then
                 NameBox(dialog).Text = FileName
@@ -105,5 +112,6 @@ Friend NotInheritable Class Dialogs
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Ticker.Dispose()
+        If Failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(Failure).Throw()
     End Sub
 End Class
